@@ -870,7 +870,7 @@ Une immense trompette résonne dans le ciel et fait vibrer toute la vallée. Tu 
 Trois chemins apparaissent devant toi… mais un seul te rapprochera de ton destin."
             RadioButton1.Text = "Tu tends la main à un mystérieux compagnon qui accepte de marcher à tes côtés. Ensemble, vous affronterez les épreuves avec confiance. Les plus grandes richesses se découvrent parfois grâce à une alliance sincère."
             RadioButton2.Text = "Tu suis un sentier bordé de fleurs où la nature semble vouloir te guider. Chaque pas révèle un nouvel indice, comme si le monde lui-même souhaitait t’aider à retrouver le trésor."
-            RadioButton3.Text = "Tu suis un sentier bordé de fleurs où la nature semble vouloir te guider. Chaque pas révèle un nouvel indice, comme si le monde lui-même souhaitait t’aider à retrouver le trésor."
+            RadioButton3.Text = "Tu t’installes à l’écart et observes la vallée en silence. Chaque détail que tu recueilles patiemment pourrait devenir la clé qui te mènera jusqu’au trésor."
         End If
 
         ' River scene, written by the opening block below when its first choice is taken. Only

@@ -1,8 +1,9 @@
 Imports Xunit
 
 ''' <summary>
-''' Walks the whole story: every choice at every scene, each route replayed on a new form. Each
-''' defeat must lay the opening out again, with its choices enabled.
+''' Walks the whole story: every choice at every scene, each route replayed on a new form. No two
+''' choices of a scene may read the same. Each defeat must lay the opening out again, with its
+''' choices enabled.
 ''' </summary>
 Public Class StoryTests
 
@@ -26,6 +27,8 @@ Public Class StoryTests
                     GameTests.Play(form, earlier)
                 Next
                 Dim scene = form.Label1.Text
+                Dim texts = GameTests.Choices(form).Select(Function(button) button.Text)
+                Assert.True(texts.Distinct().Count() = 3, "Route " & String.Join(" ", route) & " shows two choices with the same text.")
                 GameTests.Play(form, choice)
                 Assert.True(scene <> form.Label1.Text, "Route " & String.Join(" ", taken) & " leaves the scene unchanged.")
                 Select Case form.Button1.Text
